@@ -3,10 +3,9 @@ Imports Xunit
 
 ''' <summary>
 ''' The jobs of frmMain, shown as Main shows it, with the Solid Edge stand-in and the CUPS queues
-''' of stubs/cups running. The settings and the module fields are shared, so the tests run one at
-''' a time.
+''' of stubs/cups running. The settings and the module fields are shared, so the tests stay in
+''' this one class, which xunit runs one test at a time.
 ''' </summary>
-<Collection("frmMain")>
 Public Class frmMainTests
 
     ' Solid Edge runs with Document active, then the tool starts.
