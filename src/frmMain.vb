@@ -254,9 +254,9 @@ Public Class frmMain
                 If docDraft.ActiveSheet.SheetSetup.SheetSizeOption > lePaperSizeOption Then Me.lblHinweis.Text &= "    -   Verkleinerung auf A" & Trim(Str(Size))
                 Me.lblHinweis.Visible = True
                 Me.Refresh()
-                ' Drafts are printed without lePaper. For drafts, the size choice only affects the
-                ' hint text above.
-                docDraft.PrintOut(Printer, 1, vOrientation, , 1L)
+                ' The draft is printed on lePaper with no fixed scale, so the sheet is fitted to the
+                ' chosen size as the hint says.
+                docDraft.PrintOut(Printer, 1, vOrientation, lePaper)
             Case "Part"
                 Dim docPart As SolidEdgePart.PartDocument
                 docPart = oApp.ActiveDocument

@@ -77,10 +77,10 @@ Public Class frmMainTests
     <InlineData("29", "Vergrösserung auf A3")>
     <InlineData("31", "1:1 auf A3")>
     <InlineData("33", "Verkleinerung auf A3")>
-    Public Sub Ausdruck_PrintsDraftWithHintAndScale(ByVal SheetSize As String, ByVal Hinweis As String)
+    Public Sub Ausdruck_PrintsDraftOnPaperOfSizeWithHint(ByVal SheetSize As String, ByVal Hinweis As String)
         Dim f As frmMain = Starte("Plan.dft", SheetSize)
         Dim lblHinweis As Control = Finde(f, "lblHinweis")
-        Assert.Equal("PrintOut Plan.dft printer=\\printsrv.example\LS-002 copies=1 orientation=2 paper= scale=1", Klicke(f, "btnLS002A3"))
+        Assert.Equal("PrintOut Plan.dft printer=\\printsrv.example\LS-002 copies=1 orientation=2 paper=8 scale=", Klicke(f, "btnLS002A3"))
         Assert.Equal("Der Ausdruck erfolgt !!!    -   " & Hinweis, lblHinweis.Text)
     End Sub
 
