@@ -54,6 +54,7 @@ Public Class frmMain
         If iCnt > 1 Then
             MsgBox("Das Programm wurde bereits gestartet.", MsgBoxStyle.Exclamation)
             Application.Exit()
+            Exit Sub
         End If
 
 
