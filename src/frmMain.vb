@@ -118,7 +118,7 @@ Public Class frmMain
 
     ' *** Solid Edge-Objekt auf gültigkeit checken ***
     Private Sub set_SE()
-        ' On failure, End stops the process at once, so no later Load step or Exit call runs.
+        ' On failure, End stops the process at once, so no later Load, print or Exit step runs.
         oApp = fobjGetApplication()
         If oApp Is Nothing Then
             'Fehlermeldung
@@ -129,7 +129,7 @@ Public Class frmMain
 
     Private Function fobjGetApplication() As Object
         ' With Resume Next, an error from any line below is skipped too. If ActiveDocumentType
-        ' fails, m_SEObject is left unset and the function still returns the application.
+        ' fails, e.g. with no document open, Nothing is returned as when no Solid Edge runs.
         On Error Resume Next 'so geht das Programm nicht ab
         ' With no path, GetObject only attaches to a running instance and never starts one. It
         ' raises an error when none is running.
@@ -140,6 +140,7 @@ Public Class frmMain
             Exit Function
         End If
         ' *** checken ob Part, Assembly oder Draft geöffnet ist ***
+        m_SEObject = Nothing
         If fobjGetApplication.ActiveDocumentType = SolidEdgeConstants.DocumentTypeConstants.igAssemblyDocument Then
             m_SEObject = "Assembly"
         ElseIf fobjGetApplication.ActiveDocumentType = SolidEdgeConstants.DocumentTypeConstants.igDraftDocument Then
@@ -147,6 +148,7 @@ Public Class frmMain
         ElseIf fobjGetApplication.ActiveDocumentType = SolidEdgeConstants.DocumentTypeConstants.igPartDocument Then
             m_SEObject = "Part"
         End If
+        If Err.Number <> 0 Then fobjGetApplication = Nothing
     End Function
 
     Private Sub picEXIT_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picEXIT.Click
@@ -233,8 +235,10 @@ Public Class frmMain
                 lePaperSizeOption = 29
 
         End Select
-        ' If the active document was none of the three types, m_SEObject stays empty. Nothing is
-        ' printed, but the wait and exit below still happen.
+        ' The active document may have changed since the start, so its type is read again. If it
+        ' is none of the three types, m_SEObject stays empty. Nothing is printed, but the wait and
+        ' exit below still happen.
+        set_SE()
         Select Case Me.m_SEObject
             Case "Assembly"
                 Dim docAss As SolidEdgeAssembly.AssemblyDocument
