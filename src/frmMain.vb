@@ -276,7 +276,6 @@ Public Class frmMain
     End Sub
 
     Private Sub check_Printer()
-        Dim objPrintDocument As New Printing.PrintDocument
         ' All buttons start disabled and silver. Only printers found here become usable. Names are
         ' compared in lower case, so each Case string must stay lower case.
         For Each Printer As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
